@@ -11,6 +11,7 @@ Public Class LookupTests
     <Theory>
     <InlineData("ComboBox5", "0x00000001 -0", "TextBox1", "Это внутренняя ошибка ядра (kernel)")>
     <InlineData("ComboBox2", "Ускорение меню Start", "TextBox2", "В ключе HKEY_CURRENT_USER")>
+    <InlineData("ComboBox2", "Удаление пункта Избранное", "TextBox2", "NoFavoritesMenu")>
     <InlineData("ComboBox3", "Ошибка  726", "TextBox3", "726 При использовании протокола IPX")>
     <InlineData("ComboBox6", "Ошибка 800", "TextBox3", "Нет соединения с сервером")>
     <InlineData("ComboBox1", "Ошибка 10000", "TextBox5", "Решение: Есть по крайней мере")>
