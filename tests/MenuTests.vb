@@ -32,27 +32,29 @@ Public Class MenuTests
 
     <Fact>
     Public Sub HelpAboutOpensForm2ModallyUntilOk()
-        Dim dialog = ClickAndCloseDialog("О программе")
+        Dim shownText As String = Nothing
+        Dim dialog = ClickAndCloseDialog("О программе", shownText)
         Assert.IsType(Of Form2)(dialog)
-        Assert.Contains("Errorer v2.1", String.Join(" ", dialog.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
+        Assert.Contains("Errorer v2.1", shownText)
     End Sub
 
     <Fact>
     Public Sub HelpRegistrationOpensForm4ModallyUntilOk()
-        Dim dialog = ClickAndCloseDialog("Регистрация")
+        Dim dialog = ClickAndCloseDialog("Регистрация", Nothing)
         Assert.IsType(Of Form4)(dialog)
         Assert.Equal("Регистрация", dialog.Text)
     End Sub
 
     ''' <summary>
     ''' Clicks the Помощь item with the given text. A timer started first sees the modal window that
-    ''' the click opens and presses its OK button; should the window stay open, a later tick closes
-    ''' it so that the test fails instead of hanging.
+    ''' the click opens, keeps the text of its controls and presses its OK button; should the
+    ''' window stay open, a later tick closes it so that the test fails instead of hanging.
     ''' </summary>
-    Private Function ClickAndCloseDialog(itemText As String) As Form
+    Private Function ClickAndCloseDialog(itemText As String, ByRef shownText As String) As Form
         Using form As New Form1, timer As New Timer With {.Interval = 200}
             form.Show()
             Dim dialog As Form = Nothing
+            Dim text As String = Nothing
             Dim okLeftItOpen = False
             AddHandler timer.Tick,
                 Sub()
@@ -63,6 +65,7 @@ Public Class MenuTests
                         open.Close()
                     Else
                         dialog = open
+                        text = String.Join(" ", open.Controls.Cast(Of Control)().Select(Function(c) c.Text))
                         open.Controls.OfType(Of Button)().Single(Function(b) b.Text = "OK").PerformClick()
                     End If
                 End Sub
@@ -72,6 +75,7 @@ Public Class MenuTests
             Assert.NotNull(dialog)
             Assert.False(okLeftItOpen, "OK did not close the window")
             Assert.False(dialog.Visible)
+            shownText = text
             Return dialog
         End Using
     End Function
