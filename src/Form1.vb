@@ -48,11 +48,11 @@ Public Class Form1
         ' A fresh instance is created on every click, so the window always opens in its designer
         ' state. The local variable is the only reference to it; the window is disposed once it
         ' is closed.
-        Dim newFormMenuItem3 As System.Windows.Forms.Form = New Form2
+        Dim aboutForm As System.Windows.Forms.Form = New Form2
         ' ShowDialog is modal: Form1 takes no input and this call does not return until the window
         ' is closed. A second click cannot open a second copy in the meantime.
-        newFormMenuItem3.ShowDialog()
-        newFormMenuItem3.Dispose()
+        aboutForm.ShowDialog()
+        aboutForm.Dispose()
     End Sub
 
     Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -75,10 +75,10 @@ Public Class Form1
     Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click
         ' A new instance on every click; no state carries over between openings through this
         ' reference.
-        Dim newFormMenuItem4 As System.Windows.Forms.Form = New Form4
+        Dim registrationForm As System.Windows.Forms.Form = New Form4
         ' Modal, like the About window; Form1 waits on this line until the window is closed.
-        newFormMenuItem4.ShowDialog()
-        newFormMenuItem4.Dispose()
+        registrationForm.ShowDialog()
+        registrationForm.Dispose()
     End Sub
 
     Private Sub MenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
